@@ -39,10 +39,10 @@ Partial Class Form1
         Me.AboutT3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ResetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ResetGameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.leftRaftingContainer = New System.Windows.Forms.RaftingContainer
-        Me.leftRaftingContainer1 = New System.Windows.Forms.RaftingContainer
-        Me.topRaftingContainer = New System.Windows.Forms.RaftingContainer
-        Me.bottomRaftingContainer = New System.Windows.Forms.RaftingContainer
+        Me.leftRaftingContainer = New System.Windows.Forms.ToolStripPanel
+        Me.leftRaftingContainer1 = New System.Windows.Forms.ToolStripPanel
+        Me.topRaftingContainer = New System.Windows.Forms.ToolStripPanel
+        Me.bottomRaftingContainer = New System.Windows.Forms.ToolStripPanel
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
@@ -57,15 +57,11 @@ Partial Class Form1
         Me.Label8 = New System.Windows.Forms.Label
         Me.Label9 = New System.Windows.Forms.Label
         Me.Label10 = New System.Windows.Forms.Label
-        Me.SoundPlayer1 = New System.Windows.Forms.SoundPlayer
+        Me.SoundPlayer1 = New System.Media.SoundPlayer
         Me.T3ToughnessToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Label11 = New System.Windows.Forms.Label
         Me.MenuStrip1.SuspendLayout()
-        CType(Me.leftRaftingContainer, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.leftRaftingContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.topRaftingContainer, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.topRaftingContainer.SuspendLayout()
-        CType(Me.bottomRaftingContainer, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -75,7 +71,7 @@ Partial Class Form1
         'Button1
         '
         Me.Button1.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button1.BorderColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Button1.FlatAppearance.BorderColor = System.Drawing.SystemColors.ControlLightLight
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 60.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Button1.Location = New System.Drawing.Point(8, 40)
@@ -88,7 +84,7 @@ Partial Class Form1
         'Button2
         '
         Me.Button2.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button2.BorderColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Button2.FlatAppearance.BorderColor = System.Drawing.SystemColors.ControlLightLight
         Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 60.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button2.Location = New System.Drawing.Point(77, 40)
         Me.Button2.Name = "Button2"
@@ -100,7 +96,7 @@ Partial Class Form1
         'Button3
         '
         Me.Button3.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button3.BorderColor = System.Drawing.SystemColors.ControlLightLight
+        Me.Button3.FlatAppearance.BorderColor = System.Drawing.SystemColors.ControlLightLight
         Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 60.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button3.Location = New System.Drawing.Point(145, 40)
         Me.Button3.Name = "Button3"
@@ -183,7 +179,6 @@ Partial Class Form1
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(6, 2, 0, 2)
-        Me.MenuStrip1.Raft = System.Windows.Forms.RaftingSides.Top
         Me.MenuStrip1.Size = New System.Drawing.Size(333, 27)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
@@ -192,58 +187,49 @@ Partial Class Form1
         '
         Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
-        Me.FileToolStripMenuItem.SettingsKey = "Form1.FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Text = "File"
         '
         'ExitToolStripMenuItem
         '
         Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
-        Me.ExitToolStripMenuItem.SettingsKey = "Form1.ExitToolStripMenuItem"
         Me.ExitToolStripMenuItem.Text = "Exit"
         '
         'DifficultyToolStripMenuItem
         '
         Me.DifficultyToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EasyToolStripMenuItem, Me.HardToolStripMenuItem, Me.T3ToughnessToolStripMenuItem})
         Me.DifficultyToolStripMenuItem.Name = "DifficultyToolStripMenuItem"
-        Me.DifficultyToolStripMenuItem.SettingsKey = "Form1.DifficultyToolStripMenuItem"
         Me.DifficultyToolStripMenuItem.Text = "Difficulty"
         '
         'EasyToolStripMenuItem
         '
         Me.EasyToolStripMenuItem.Name = "EasyToolStripMenuItem"
-        Me.EasyToolStripMenuItem.SettingsKey = "Form1.EasyToolStripMenuItem"
         Me.EasyToolStripMenuItem.Text = "Easy"
         '
         'HardToolStripMenuItem
         '
         Me.HardToolStripMenuItem.Name = "HardToolStripMenuItem"
-        Me.HardToolStripMenuItem.SettingsKey = "Form1.HardToolStripMenuItem"
         Me.HardToolStripMenuItem.Text = "Master Challenge"
         '
         'AboutToolStripMenuItem
         '
         Me.AboutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutT3ToolStripMenuItem})
         Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
-        Me.AboutToolStripMenuItem.SettingsKey = "Form1.AboutToolStripMenuItem"
         Me.AboutToolStripMenuItem.Text = "About"
         '
         'AboutT3ToolStripMenuItem
         '
         Me.AboutT3ToolStripMenuItem.Name = "AboutT3ToolStripMenuItem"
-        Me.AboutT3ToolStripMenuItem.SettingsKey = "Form1.AboutT3ToolStripMenuItem"
         Me.AboutT3ToolStripMenuItem.Text = "About T3"
         '
         'ResetToolStripMenuItem
         '
         Me.ResetToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ResetGameToolStripMenuItem})
         Me.ResetToolStripMenuItem.Name = "ResetToolStripMenuItem"
-        Me.ResetToolStripMenuItem.SettingsKey = "Form1.ResetToolStripMenuItem"
         Me.ResetToolStripMenuItem.Text = "Reset"
         '
         'ResetGameToolStripMenuItem
         '
         Me.ResetGameToolStripMenuItem.Name = "ResetGameToolStripMenuItem"
-        Me.ResetGameToolStripMenuItem.SettingsKey = "Form1.ResetGameToolStripMenuItem"
         Me.ResetGameToolStripMenuItem.Text = "Reset Game"
         '
         'leftRaftingContainer
@@ -406,7 +392,6 @@ Partial Class Form1
         'T3ToughnessToolStripMenuItem
         '
         Me.T3ToughnessToolStripMenuItem.Name = "T3ToughnessToolStripMenuItem"
-        Me.T3ToughnessToolStripMenuItem.SettingsKey = "Form1.T3ToughnessToolStripMenuItem"
         Me.T3ToughnessToolStripMenuItem.Text = "T3 Toughness"
         '
         'Label11
@@ -455,12 +440,8 @@ Partial Class Form1
         Me.Name = "Form1"
         Me.Text = "T3, Tic Tac Toe, SyvoTo"
         Me.MenuStrip1.ResumeLayout(False)
-        CType(Me.leftRaftingContainer, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.leftRaftingContainer1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.topRaftingContainer, System.ComponentModel.ISupportInitialize).EndInit()
         Me.topRaftingContainer.ResumeLayout(False)
         Me.topRaftingContainer.PerformLayout()
-        CType(Me.bottomRaftingContainer, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
@@ -479,10 +460,10 @@ Partial Class Form1
     Friend WithEvents Button8 As System.Windows.Forms.Button
     Friend WithEvents Button9 As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents leftRaftingContainer As System.Windows.Forms.RaftingContainer
-    Friend WithEvents leftRaftingContainer1 As System.Windows.Forms.RaftingContainer
-    Friend WithEvents topRaftingContainer As System.Windows.Forms.RaftingContainer
-    Friend WithEvents bottomRaftingContainer As System.Windows.Forms.RaftingContainer
+    Friend WithEvents leftRaftingContainer As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents leftRaftingContainer1 As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents topRaftingContainer As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents bottomRaftingContainer As System.Windows.Forms.ToolStripPanel
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -506,7 +487,7 @@ Partial Class Form1
     Friend WithEvents AboutT3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetGameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SoundPlayer1 As System.Windows.Forms.SoundPlayer
+    Friend WithEvents SoundPlayer1 As System.Media.SoundPlayer
     Friend WithEvents T3ToughnessToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label11 As System.Windows.Forms.Label
 

@@ -14,7 +14,7 @@ Public Class Form1
     ''' completing O's own lines.
     ''' </summary>
     Dim xw As Integer = 0, ow As Integer = 0, gp As Integer = 0, difficulty As Integer = 0
-    Dim sound1 As New System.Windows.Forms.SoundPlayer
+    Dim sound1 As New System.Media.SoundPlayer
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         p1 = ""
         p2 = ""

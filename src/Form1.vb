@@ -352,12 +352,13 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' A click on a filled square is ignored. An empty square gets X, the board is redrawn and
-        ' checked, and then the computer answers and the board is checked again.
+        ' checked, and then, unless that ended the game and cleared the board, the computer
+        ' answers and the board is checked again.
         If p1 = "" Then
             p1 = "X"
             shows()
             wins()
-            myturn()
+            If p1 = "X" Then myturn()
             shows()
             wins()
         End If
@@ -368,7 +369,7 @@ Public Class Form1
             p2 = "X"
             shows()
             wins()
-            myturn()
+            If p2 = "X" Then myturn()
             shows()
             wins()
         End If
@@ -379,7 +380,7 @@ Public Class Form1
             p3 = "X"
             shows()
             wins()
-            myturn()
+            If p3 = "X" Then myturn()
             shows()
             wins()
         End If
@@ -390,7 +391,7 @@ Public Class Form1
             p4 = "X"
             shows()
             wins()
-            myturn()
+            If p4 = "X" Then myturn()
             shows()
             wins()
         End If
@@ -401,7 +402,7 @@ Public Class Form1
             p5 = "X"
             shows()
             wins()
-            myturn()
+            If p5 = "X" Then myturn()
             shows()
             wins()
         End If
@@ -412,7 +413,7 @@ Public Class Form1
             p6 = "X"
             shows()
             wins()
-            myturn()
+            If p6 = "X" Then myturn()
             shows()
             wins()
         End If
@@ -423,7 +424,7 @@ Public Class Form1
             p7 = "X"
             shows()
             wins()
-            myturn()
+            If p7 = "X" Then myturn()
             shows()
             wins()
         End If
@@ -434,7 +435,7 @@ Public Class Form1
             p8 = "X"
             shows()
             wins()
-            myturn()
+            If p8 = "X" Then myturn()
             shows()
             wins()
         End If
@@ -445,7 +446,7 @@ Public Class Form1
             p9 = "X"
             shows()
             wins()
-            myturn()
+            If p9 = "X" Then myturn()
             shows()
             wins()
         End If

@@ -116,7 +116,7 @@ Public Class Form1Tests
                     Assert.Equal("1", Text(game, "Label5"))
                     Assert.Equal("1", Text(game, "Label2"))
                     Assert.Equal("100 %", Text(game, "Label7"))
-                    Assert.DoesNotContain("X", Board(game))
+                    Assert.Equal("---------", Board(game))
                 End Sub)
     End Sub
 
@@ -128,6 +128,7 @@ Public Class Form1Tests
                      Assert.Equal("0", Text(game, "Label5"))
                      Assert.Equal("0", Text(game, "Label6"))
                      Assert.Equal("100 %", Text(game, "Label10"))
+                     Assert.Equal("---------", Board(game))
                  End Sub)
     End Sub
 
